@@ -1,5 +1,73 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class Form1
     Inherits System.Windows.Forms.Form
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+    Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
+    Friend WithEvents EmissorasToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents OpçõesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Acerca2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents radios As System.Windows.Forms.ListBox
+    Friend WithEvents pesquisar As System.Windows.Forms.TextBox
+    Friend WithEvents country As System.Windows.Forms.PictureBox
+    Friend WithEvents panel_1 As System.Windows.Forms.Panel
+    Friend WithEvents OuvirÚltimaEmissoraToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PausaToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ie As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MinimizarNaBarraTarefasToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents OpcoesAvancadasToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DesconectarToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents EfetuarRegistoToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents sair As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AcercaDesteProgramaToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents EstadoDoLeitorToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents onl As System.Windows.Forms.PictureBox
+    Friend WithEvents vol_value As System.Windows.Forms.Label
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents PictureBox10 As System.Windows.Forms.PictureBox
+    Friend WithEvents b_next As System.Windows.Forms.PictureBox
+    Friend WithEvents back As System.Windows.Forms.PictureBox
+    Friend WithEvents offl As System.Windows.Forms.PictureBox
+    Friend WithEvents definir_som_0 As System.Windows.Forms.LinkLabel
+    Friend WithEvents vol As System.Windows.Forms.ProgressBar
+    Friend WithEvents lista2 As System.Windows.Forms.ListBox
+    Friend WithEvents valuetemp1 As System.Windows.Forms.Label
+    Friend WithEvents valuetemp2 As System.Windows.Forms.Label
+    Friend WithEvents chatpage As System.Windows.Forms.WebBrowser
+    Friend WithEvents Timerinfo As System.Windows.Forms.Timer
+    Friend WithEvents Timerinfo2 As System.Windows.Forms.Timer
+    Friend WithEvents tentarconectar1 As System.Windows.Forms.Timer
+    Friend WithEvents proc_actualizar As System.Windows.Forms.Timer
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents notif1 As System.Windows.Forms.Label
+    Friend WithEvents Pict_name As System.Windows.Forms.PictureBox
+    Friend WithEvents progress1 As System.Windows.Forms.ProgressBar
+    Friend WithEvents PictureBox9 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox4 As System.Windows.Forms.PictureBox
+    Friend WithEvents valcontrolo1 As System.Windows.Forms.Label
+    Friend WithEvents controlanimsom1 As System.Windows.Forms.Timer
+    Friend WithEvents controlanim1 As System.Windows.Forms.Timer
+    Friend WithEvents graf As System.Windows.Forms.PictureBox
+    Friend WithEvents playbar As System.Windows.Forms.NotifyIcon
+    Friend WithEvents PictureBox6 As System.Windows.Forms.PictureBox
+    Friend WithEvents logonotavailable As System.Windows.Forms.PictureBox
+    Friend WithEvents nemiss As System.Windows.Forms.Label
+    Friend WithEvents infortemp1 As System.Windows.Forms.Label
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
 
     'NOTA: o procedimento a seguir é exigido pelo Windows Form Designer
     'Pode ser modificado usando o Windows Form Designer.  

@@ -49,6 +49,44 @@ Partial Public Class Form1
     Friend WithEvents verificar_conta As System.Windows.Forms.Timer
     Friend WithEvents recsound As System.Windows.Forms.PictureBox
 
+    Dim localtemp As String = ""
+    Dim temphomedir As String = ""
+    Dim localoffiles As String = ""
+    Dim validatelogin As String = ""
+    Dim userid As String = ""
+    Dim useridpass As String = ""
+    Dim saveinfo As String = ""
+    Dim ler As String = ""
+    Friend estadoconta As Integer = 0
+    Friend nradio As New List(Of radio)
+
+    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        localtemp = Path.GetTempPath()
+        temphomedir = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData), "KCatch")
+        localoffiles = My.Settings.servidor
+        validatelogin = localoffiles & "engine/control/login.php?"
+        Directory.CreateDirectory(temphomedir)
+        My.Computer.Registry.CurrentUser.CreateSubKey("Software\KCatch").Close()
+        carregar_favoritos()
+        animinfo.Start()
+        controlinicial.Start()
+        startinfo.Start()
+        Timer1.Start()
+        For Each periodico As Timer In {proc_actualizar, verificar_conta, contrololig, tentarconectar1, controlanimsom1, Timercontrolprog, actualizar_img, actualizar_fav}
+            periodico.Start()
+        Next
+    End Sub
+
+    Private Sub carregar_favoritos()
+        favoritos.Items.Clear()
+        If File.Exists(temphomedir & "\favoritos.db") Then favoritos.Items.AddRange(File.ReadAllText(temphomedir & "\favoritos.db").Split({","c}, StringSplitOptions.RemoveEmptyEntries))
+    End Sub
+
+    Private Sub animinfo_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles animinfo.Tick
+        Opacity += 0.1
+        If Opacity >= 1 Then animinfo.Stop()
+    End Sub
+
     Public Function desencriptar(ByVal lista As String) As Object
         lista = lista.Replace("@", "d")
         lista = lista.Replace("£", "a")

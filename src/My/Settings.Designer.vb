@@ -43,6 +43,15 @@ Namespace My
                 Return defaultInstance
             End Get
         End Property
+        
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("https://www.radio-catch.example/kcatch/")>  _
+        Public ReadOnly Property servidor() As String
+            Get
+                Return CType(Me("servidor"),String)
+            End Get
+        End Property
     End Class
 End Namespace
 

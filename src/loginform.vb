@@ -1,0 +1,3 @@
+Public Class loginform
+
+End Class

@@ -1,0 +1,63 @@
+Imports System.Reflection
+Imports System.Threading
+
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' Runs the program's forms on one thread with a message loop, as the program does, so that the
+''' forms' default instances and timers behave as they do when KCatch runs.
+''' </summary>
+Public Class Ui
+    Private Shared ReadOnly alvo As Control = Iniciar()
+
+    Private Shared Function Iniciar() As Control
+        Dim pronto As New ManualResetEvent(False)
+        Dim controlo As Control = Nothing
+        Dim fio As New Thread(Sub()
+                                  controlo = New Control()
+                                  Dim criado As IntPtr = controlo.Handle
+                                  pronto.Set()
+                                  Application.Run()
+                              End Sub)
+        fio.SetApartmentState(ApartmentState.STA)
+        fio.IsBackground = True
+        fio.Start()
+        pronto.WaitOne()
+        Return controlo
+    End Function
+
+    Public Shared Function Run(Of T)(ByVal f As Func(Of T)) As T
+        Return CType(alvo.Invoke(f), T)
+    End Function
+
+    Public Shared Sub Run(ByVal a As Action)
+        alvo.Invoke(a)
+    End Sub
+
+    ''' <summary>Waits, letting the forms' timers tick, until the condition holds on the forms' thread.</summary>
+    Public Shared Function Wait(ByVal condicao As Func(Of Boolean), Optional ByVal segundos As Integer = 15) As Boolean
+        Dim fim As Date = Now.AddSeconds(segundos)
+        Do
+            If Run(condicao) Then Return True
+            Thread.Sleep(100)
+        Loop While Now < fim
+        Return False
+    End Function
+
+    ''' <summary>Starts an action that opens a message box, closes the box and returns its text.</summary>
+    Public Shared Function Message(ByVal a As Action) As String
+        Dim texto As String = Nothing
+        alvo.BeginInvoke(a)
+        Assert.True(Wait(Function()
+                             For Each f As Form In Application.OpenForms
+                                 If f.GetType.Name = "MessageBoxForm" Then
+                                     texto = CStr(f.GetType.GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f))
+                                     f.Close()
+                                     Return True
+                                 End If
+                             Next
+                             Return False
+                         End Function), "no message box")
+        Return texto
+    End Function
+End Class
