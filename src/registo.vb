@@ -39,7 +39,7 @@ Public Class registo
             My.Computer.FileSystem.DeleteFile(tempdirectory & "\kcatch_tempfiles\op_re.db")
         End If
         Try
-            My.Computer.Network.DownloadFile("https://www.radio-catch.example/kcatch/engine/control/registo.php?uiuser=" & Uri.EscapeDataString(fuser.Text) & "&uiemail=" & Uri.EscapeDataString(femail.Text) & "&uipass=" & md5pass, tempdirectory & "\kcatch_tempfiles\op_re.db")
+            My.Computer.Network.DownloadFile(My.Settings.servidor & "engine/control/registo.php?uiuser=" & Uri.EscapeDataString(fuser.Text) & "&uiemail=" & Uri.EscapeDataString(femail.Text) & "&uipass=" & md5pass, tempdirectory & "\kcatch_tempfiles\op_re.db")
             Dim msgreaded As StreamReader = File.OpenText(tempdirectory & "\kcatch_tempfiles\op_re.db")
             While msgreaded.EndOfStream = False
                 leitura = msgreaded.ReadLine

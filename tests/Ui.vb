@@ -26,6 +26,39 @@ Public Class Ui
         Return controlo
     End Function
 
+    ''' <summary>The stand-in server, started once for the run; the servidor setting points at it.</summary>
+    Public Shared ReadOnly Endereco As String = IniciarServidor()
+
+    Private Shared Function IniciarServidor() As String
+        Dim livre As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
+        livre.Start()
+        Dim porta As Integer = CType(livre.LocalEndpoint, Net.IPEndPoint).Port
+        livre.Stop()
+        Dim fio As New Thread(Sub() servidor.Servidor.Main({CStr(porta)}))
+        fio.IsBackground = True
+        fio.Start()
+        For tentativa As Integer = 1 To 50
+            Try
+                Using ligacao As New Net.Sockets.TcpClient("127.0.0.1", porta)
+                End Using
+                Exit For
+            Catch ex As Net.Sockets.SocketException
+                Thread.Sleep(100)
+            End Try
+        Next
+        kcatch.My.MySettings.Default("servidor") = "http://127.0.0.1:" & porta & "/"
+        Return "http://127.0.0.1:" & porta & "/"
+    End Function
+
+    ''' <summary>Opens a new main window as the program does at its start, talking to the stand-in server.</summary>
+    Public Shared Sub Programa()
+        Dim servidor As String = Endereco
+        Run(Sub()
+                kcatch.My.MyProject.Forms.Form1 = Nothing
+                kcatch.My.MyProject.Forms.Form1.Show()
+            End Sub)
+    End Sub
+
     Public Shared Function Run(Of T)(ByVal f As Func(Of T)) As T
         Return CType(alvo.Invoke(f), T)
     End Function
