@@ -59,6 +59,11 @@ Partial Public Class Form1
     Dim ler As String = ""
     Friend estadoconta As Integer = 0
     Friend nradio As New List(Of radio)
+    Dim emissora As radio = Nothing
+    Dim logoemissora As radio = Nothing
+    Dim paradopeloutilizador As Boolean = False
+    Dim ultimalista As ListBox = Nothing
+    Dim ultimapesquisa As String = ""
 
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         localtemp = Path.GetTempPath()
@@ -85,6 +90,171 @@ Partial Public Class Form1
     Private Sub animinfo_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles animinfo.Tick
         Opacity += 0.1
         If Opacity >= 1 Then animinfo.Stop()
+    End Sub
+
+    Private Sub controlinicial_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles controlinicial.Tick, proc_actualizar.Tick
+        controlinicial.Stop()
+        Try
+            For Each lista As String In {"PT", "BR"}
+                My.Computer.Network.DownloadFile(localoffiles & "engine/emissoras.php?pais=" & lista, localtemp & "emissoras.db", "", "", False, 100000, True)
+                My.Computer.Registry.SetValue("HKEY_CURRENT_USER\Software\KCatch\", If(lista = "PT", "Emissoras", "EmissorasBR"), desencriptar(File.ReadAllText(localtemp & "emissoras.db")))
+            Next
+        Catch ex As Exception
+
+        End Try
+        actualizar_final.Start()
+    End Sub
+
+    Private Sub actualizar_final_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles actualizar_final.Tick
+        actualizar_final.Stop()
+        nradio = lista_radios("Emissoras")
+        Dim brasil As Boolean = Convert.ToInt32(My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\KCatch\", "Pais", Nothing)) = 32
+        Dim lista As List(Of radio) = If(brasil, lista_radios("EmissorasBR"), nradio)
+        radios.Items.Clear()
+        radios.Items.AddRange(lista.Select(Function(r) r.nome_radio).ToArray)
+        nemiss.Text = Convert.ToString(lista.Count)
+        pais.BackgroundImage = If(brasil, br1.BackgroundImage, pt1.BackgroundImage)
+    End Sub
+
+    ' The stations of a list kept in the registry as "name,stream,site," repeated.
+    Private Function lista_radios(ByVal valor As String) As List(Of radio)
+        Dim campos() As String = Convert.ToString(My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\KCatch\", valor, "")).Split(","c)
+        Dim lista As New List(Of radio)
+        For i As Integer = 0 To campos.Length - 3 Step 3
+            lista.Add(New radio With {.nome_radio = campos(i), .stream_radio = campos(i + 1), .site_radio = campos(i + 2)})
+        Next
+        Return lista
+    End Function
+
+    Private Sub EmissorasToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EmissorasToolStripMenuItem.Click, PictureBox10.Click
+        radios.Visible = Not radios.Visible
+    End Sub
+
+    Private Sub pais_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pais.Click
+        Form4.Show()
+    End Sub
+
+    Private Sub radios_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles radios.SelectedIndexChanged, lista2.SelectedIndexChanged, favoritos.SelectedIndexChanged
+        If CType(sender, ListBox).SelectedIndex <> -1 Then ultimalista = CType(sender, ListBox)
+    End Sub
+
+    ' The station selected in the list last chosen from (the station list when none was).
+    Private Function selecionada() As String
+        Dim lista As ListBox = If(ultimalista, radios)
+        Return If(lista.SelectedItem Is Nothing, Nothing, lista.SelectedItem.ToString)
+    End Function
+
+    Private Sub tocar(ByVal nome As String)
+        For Each r As radio In nradio.Concat(lista_radios("EmissorasBR"))
+            If r.nome_radio = nome Then
+                emissora = r
+                paradopeloutilizador = False
+                mp1.URL = r.stream_radio
+                Return
+            End If
+        Next
+    End Sub
+
+    Private Sub onl_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles onl.Click
+        If selecionada() Is Nothing Then
+            MsgBox("Selecione uma emissora na lista.", MsgBoxStyle.Information)
+        Else
+            tocar(selecionada())
+        End If
+    End Sub
+
+    Private Sub offl_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles offl.Click
+        mp1.Ctlcontrols.stop()
+        paradopeloutilizador = True
+    End Sub
+
+    Private Sub back_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles back.Click, b_next.Click
+        If radios.Items.Count = 0 Then Return
+        radios.SelectedIndex = Math.Max(0, Math.Min(radios.Items.Count - 1, radios.SelectedIndex + If(sender Is back, -1, 1)))
+        tocar(radios.SelectedItem.ToString)
+    End Sub
+
+    Private Sub PausaToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PausaToolStripMenuItem.Click, PausaToolStripMenuItem1.Click
+        If mp1.playState = WMPLib.WMPPlayState.wmppsPlaying Then mp1.Ctlcontrols.pause() Else mp1.Ctlcontrols.play()
+    End Sub
+
+    Private Sub definir_som_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles definir_som_0.LinkClicked, definir_som_50.LinkClicked, vol_value.Click
+        Dim valor As Integer = If(sender Is definir_som_0, 0, If(sender Is definir_som_50, 50, Math.Min(mp1.settings.volume + 10, 100)))
+        mp1.settings.volume = valor
+        vol.Value = valor
+        vol_value.Text = Convert.ToString(valor)
+    End Sub
+
+    Private Sub contrololig_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles contrololig.Tick
+        If emissora IsNot Nothing Then infor1.Text = emissora.nome_radio & " - " & mp1.status
+    End Sub
+
+    Private Sub tentarconectar1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tentarconectar1.Tick
+        If emissora IsNot Nothing AndAlso Not paradopeloutilizador AndAlso mp1.playState <> WMPLib.WMPPlayState.wmppsPlaying AndAlso mp1.playState <> WMPLib.WMPPlayState.wmppsPaused Then mp1.URL = emissora.stream_radio
+    End Sub
+
+    Private Sub controlanimsom1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles controlanimsom1.Tick
+        controlanim1.Enabled = (mp1.playState = WMPLib.WMPPlayState.wmppsPlaying)
+    End Sub
+
+    Private Sub controlanim1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles controlanim1.Tick
+        If progress1.Value < progress1.Maximum Then progress1.PerformStep() Else progress1.Value = 0
+    End Sub
+
+    Private Sub Timercontrolprog_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timercontrolprog.Tick
+        playbar.Text = If(emissora Is Nothing, "KCatch", emissora.nome_radio & " - " & mp1.status)
+        PausaToolStripMenuItem1.Text = If(mp1.playState = WMPLib.WMPPlayState.wmppsPlaying, "Pausa", "Continuar a ouvir")
+    End Sub
+
+    Private Sub actualizar_img_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles actualizar_img.Tick
+        If emissora Is Nothing OrElse emissora Is logoemissora Then Return
+        logoemissora = emissora
+        Try
+            logo.Load(localoffiles & "engine/logos/" & Uri.EscapeDataString(emissora.nome_radio) & ".png")
+            logo.Visible = True
+            logonotavailable.Visible = False
+        Catch ex As Exception
+            logo.Visible = False
+            logonotavailable.Visible = True
+        End Try
+    End Sub
+
+    Private Sub EstadoDoLeitorToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EstadoDoLeitorToolStripMenuItem.Click
+        MsgBox("Estado: " & mp1.status & vbCrLf & "Emissora: " & If(emissora Is Nothing, "nenhuma", emissora.nome_radio) & vbCrLf & "Volume: " & mp1.settings.volume, MsgBoxStyle.Information)
+    End Sub
+
+    Private Sub Acerca2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Acerca2.Click
+        EstadoDoLeitorToolStripMenuItem.Text = "Estado do leitor: " & mp1.status
+    End Sub
+
+    Private Sub AcercaDesteProgramaToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AcercaDesteProgramaToolStripMenuItem.Click
+        informacoes.Show()
+    End Sub
+
+    Private Sub ie_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ie.Click, PictureBox1.Click, PictureBox4.Click, PictureBox6.Click, PictureBox9.Click
+        If emissora Is Nothing Then
+            MsgBox("Não está a ouvir nenhuma emissora.", MsgBoxStyle.Information)
+        Else
+            Process.Start(emissora.site_radio)
+        End If
+    End Sub
+
+    Private Sub pesquisar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pesquisar.Click
+        If pesquisar.Text = "Pesquisar" Then pesquisar.Text = ""
+        lista2.Visible = True
+    End Sub
+
+    Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
+        If pesquisar.Text = ultimapesquisa Then Return
+        ultimapesquisa = pesquisar.Text
+        lista2.Items.Clear()
+        For Each r As radio In nradio.Concat(lista_radios("EmissorasBR"))
+            If r.nome_radio.ToLower.Contains(pesquisar.Text.ToLower) Then lista2.Items.Add(r.nome_radio)
+        Next
+    End Sub
+
+    Private Sub ocultar_1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ocultar_1.Click
+        lista2.Visible = Not lista2.Visible
     End Sub
 
     Public Function desencriptar(ByVal lista As String) As Object

@@ -31,4 +31,37 @@ Public Class EmissorasTests
         Assert.Equal("3", Ui.Run(Function() MyProject.Forms.Form1.nemiss.Text))
         Assert.Equal(193, Registry.GetValue(chave, "Pais", 0))
     End Sub
+
+    <Fact>
+    Public Sub ListasDoServidorCarregamAoIniciar()
+        Ui.Programa()
+        Assert.StartsWith("Rádio Alfa," & Ui.Endereco & "stream/alfa," & Ui.Endereco & "site/alfa,Onda Norte,", CStr(Registry.GetValue(chave, "Emissoras", "")))
+        Assert.StartsWith("Rádio Paulista," & Ui.Endereco & "stream/paulista,", CStr(Registry.GetValue(chave, "EmissorasBR", "")))
+        Assert.Equal({"Rádio Alfa", "Onda Norte", "Rádio Atlântico"}, Ui.Run(Function() Ui.Form1.radios.Items.Cast(Of String).ToArray))
+        Assert.Equal("3", Ui.Run(Function() Ui.Form1.nemiss.Text))
+    End Sub
+
+    <Fact>
+    Public Sub ListaDoBrasilTocaOStreamDaEmissoraBrasileira()
+        Ui.Programa()
+        Ui.Run(Sub()
+                   Ui.Clicar(Ui.Form1.pais)
+                   MyProject.Forms.Form4.brasilband.PerformClick()
+                   Ui.Form1.radios.SelectedItem = "Onda Carioca"
+                   Ui.Clicar(Ui.Form1.onl)
+               End Sub)
+        Assert.Equal(Ui.Endereco & "stream/carioca", Ui.Run(Function() Ui.Form1.mp1.URL))
+    End Sub
+
+    <Fact>
+    Public Sub PesquisaEncontraEmissorasDasDuasListasEmQualquerCaixa()
+        Ui.Programa()
+        Ui.Run(Sub()
+                   Ui.Clicar(Ui.Form1.pesquisar)
+                   Ui.Form1.pesquisar.Text = "oNDA"
+               End Sub)
+        Assert.True(Ui.Wait(Function() Ui.Form1.lista2.Items.Count = 2))
+        Assert.Equal({"Onda Norte", "Onda Carioca"}, Ui.Run(Function() Ui.Form1.lista2.Items.Cast(Of String).ToArray))
+        Assert.True(Ui.Run(Function() Ui.Form1.lista2.Visible))
+    End Sub
 End Class

@@ -53,10 +53,24 @@ Public Class Ui
     ''' <summary>Opens a new main window as the program does at its start, talking to the stand-in server.</summary>
     Public Shared Sub Programa()
         Dim servidor As String = Endereco
+        Registry.SetValue("HKEY_CURRENT_USER\Software\KCatch", "Pais", 193)
         Run(Sub()
                 kcatch.My.MyProject.Forms.Form1 = Nothing
-                kcatch.My.MyProject.Forms.Form1.Show()
+                Form1.Show()
             End Sub)
+        Assert.True(Wait(Function() Form1.radios.Items.Count > 0), "no stations")
+    End Sub
+
+    ''' <summary>The program's main window (its default instance, as the forms use it).</summary>
+    Public Shared ReadOnly Property Form1 As kcatch.Form1
+        Get
+            Return kcatch.My.MyProject.Forms.Form1
+        End Get
+    End Property
+
+    ''' <summary>Raises a control's event as a user's click does (OnClick, OnLinkClicked...).</summary>
+    Public Shared Sub Clicar(ByVal controlo As Object, Optional ByVal metodo As String = "OnClick", Optional ByVal args As EventArgs = Nothing)
+        controlo.GetType.GetMethod(metodo, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(controlo, {If(args, EventArgs.Empty)})
     End Sub
 
     Public Shared Function Run(Of T)(ByVal f As Func(Of T)) As T
