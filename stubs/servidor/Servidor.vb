@@ -10,7 +10,7 @@ Imports System.Threading
 Public Module Servidor
     Private ReadOnly utilizadores As New Dictionary(Of String, String)
     Private ReadOnly favoritos As New Dictionary(Of String, String)
-    Private ReadOnly pasta As String = AppDomain.CurrentDomain.BaseDirectory
+    Private ReadOnly pasta As String = Path.GetDirectoryName(Reflection.Assembly.GetExecutingAssembly().Location)
     Private base As String
 
     Public Sub Main(ByVal args As String())
@@ -46,12 +46,9 @@ Public Module Servidor
             Else
                 resposta.StatusCode = 404
             End If
-        Catch ex As Exception
-            resposta.StatusCode = 500
-        End Try
-        Try
             resposta.Close()
         Catch ex As Exception
+            resposta.Abort()
         End Try
     End Sub
 
