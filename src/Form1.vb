@@ -64,6 +64,10 @@ Partial Public Class Form1
     Dim paradopeloutilizador As Boolean = False
     Dim ultimalista As ListBox = Nothing
     Dim ultimapesquisa As String = ""
+    Dim contaativa As String = ""
+    Dim gravacao As Threading.Thread = Nothing
+    Dim agravar As Boolean = False
+    Dim segundosgravados As Integer = 0
 
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         localtemp = Path.GetTempPath()
@@ -186,7 +190,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub contrololig_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles contrololig.Tick
-        If emissora IsNot Nothing Then infor1.Text = emissora.nome_radio & " - " & mp1.status
+        If emissora IsNot Nothing AndAlso Not segundo.Enabled Then infor1.Text = emissora.nome_radio & " - " & mp1.status
     End Sub
 
     Private Sub tentarconectar1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tentarconectar1.Tick
@@ -255,6 +259,145 @@ Partial Public Class Form1
 
     Private Sub ocultar_1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ocultar_1.Click
         lista2.Visible = Not lista2.Visible
+    End Sub
+
+    Private Sub startinfo_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles startinfo.Tick, verificar_conta.Tick
+        startinfo.Stop()
+        verificarconta()
+    End Sub
+
+    ' Checks the saved account on the server; a new login brings the favourites kept there.
+    Friend Sub verificarconta()
+        makelogin()
+        EfetuarRegistoToolStripMenuItem.Visible = (estadoconta = 0)
+        DesconectarToolStripMenuItem.Visible = (estadoconta = 1)
+        If estadoconta = 1 AndAlso userid <> contaativa Then obter_favoritos()
+        contaativa = If(estadoconta = 1, userid, "")
+    End Sub
+
+    Private Sub EfetuarRegistoToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EfetuarRegistoToolStripMenuItem.Click
+        registo.Show()
+    End Sub
+
+    Private Sub OpcoesAvancadasToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OpcoesAvancadasToolStripMenuItem.Click
+        loginform.Show()
+    End Sub
+
+    Private Sub DesconectarToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DesconectarToolStripMenuItem.Click
+        apagar_ultima_radio_bd()
+        My.Computer.Registry.SetValue("HKEY_CURRENT_USER\Software\KCatch\", "log_u_id", "")
+        My.Computer.Registry.SetValue("HKEY_CURRENT_USER\Software\KCatch\", "log_u_p", "")
+        estadoconta = 0
+        contaativa = ""
+        EfetuarRegistoToolStripMenuItem.Visible = True
+        DesconectarToolStripMenuItem.Visible = False
+    End Sub
+
+    Private Sub adicionarfavoritos_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles adicionarfavoritos.Click
+        Dim nome As String = selecionada()
+        If nome Is Nothing Then
+            MsgBox("Selecione a emissora que quer adicionar aos favoritos.", MsgBoxStyle.Information)
+            Return
+        End If
+        If Not favoritos.Items.Contains(nome) Then favoritos.Items.Add(nome)
+        File.WriteAllText(temphomedir & "\favoritos.db", String.Join(",", favoritos.Items.Cast(Of String)))
+        notif1.Text = nome & " está nos favoritos."
+        notif1.Visible = True
+        Timerinfo.Start()
+    End Sub
+
+    Private Sub actualizar_fav_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles actualizar_fav.Tick
+        If Convert.ToInt32(My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\KCatch\", "upfav", 0)) = 1 Then
+            carregar_favoritos()
+            My.Computer.Registry.SetValue("HKEY_CURRENT_USER\Software\KCatch\", "upfav", 0)
+        End If
+    End Sub
+
+    Private Sub ocultar_2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ocultar_2.Click
+        favoritos.Visible = Not favoritos.Visible
+        adicionarfavoritos.Visible = favoritos.Visible
+    End Sub
+
+    Private Sub Timerinfo_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timerinfo.Tick, Timerinfo2.Tick
+        CType(sender, Timer).Stop()
+        If sender Is Timerinfo Then notif1.Visible = False Else notif_n2.Visible = False
+    End Sub
+
+    Private Sub saveemiss_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles saveemiss.Click
+        If gravacao IsNot Nothing Then
+            agravar = False
+            gravacao.Join()
+            gravacao = Nothing
+            segundo.Stop()
+            recsound.Visible = False
+            saveemiss.Text = "Gravar emissão"
+            notif_n2.Text = "Gravação guardada em " & guardarficheiro.FileName
+            notif_n2.Visible = True
+            Timerinfo2.Start()
+        ElseIf emissora Is Nothing OrElse mp1.playState <> WMPLib.WMPPlayState.wmppsPlaying Then
+            MsgBox("Para gravar, comece por ouvir uma emissora.", MsgBoxStyle.Information)
+        ElseIf guardarficheiro.ShowDialog() = DialogResult.OK Then
+            Dim origem As String = emissora.stream_radio
+            Dim destino As String = guardarficheiro.FileName
+            agravar = True
+            segundosgravados = 0
+            gravacao = New Threading.Thread(Sub() gravar(origem, destino))
+            gravacao.IsBackground = True
+            gravacao.Start()
+            recsound.Visible = True
+            segundo.Start()
+            saveemiss.Text = "Parar gravação"
+        End If
+    End Sub
+
+    ' Copies the stream into the file until the recording is stopped.
+    Private Sub gravar(ByVal origem As String, ByVal destino As String)
+        Try
+            Using leitura As Stream = New Net.WebClient().OpenRead(origem), escrita As FileStream = File.Create(destino)
+                Dim bloco(8191) As Byte
+                Dim lidos As Integer = leitura.Read(bloco, 0, bloco.Length)
+                While agravar AndAlso lidos > 0
+                    escrita.Write(bloco, 0, lidos)
+                    lidos = leitura.Read(bloco, 0, bloco.Length)
+                End While
+            End Using
+        Catch ex As Exception
+
+        End Try
+    End Sub
+
+    Private Sub segundo_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles segundo.Tick
+        segundosgravados += 1
+        infor1.Text = "A gravar: " & segundosgravados & " s"
+    End Sub
+
+    Private Sub minimizar_1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles minimizar_1.Click, MinimizarNaBarraTarefasToolStripMenuItem.Click
+        Me.Hide()
+        playbar.ShowBalloonTip(3000, "KCatch", "O KCatch continua na área de notificação.", ToolTipIcon.Info)
+    End Sub
+
+    Private Sub AbrirRadioOnlineToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AbrirRadioOnlineToolStripMenuItem.Click
+        Me.Show()
+    End Sub
+
+    Private Sub LinhaComandosProgramaToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LinhaComandosProgramaToolStripMenuItem.Click
+        MsgBox(String.Join(" ", My.Application.CommandLineArgs), MsgBoxStyle.Information)
+    End Sub
+
+    Private Sub sair_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles sair.Click, SairToolStripMenuItem.Click
+        saveinfo = String.Join(",", favoritos.Items.Cast(Of String))
+        If estadoconta = 1 Then
+            registarefechar()
+            apagar_ultima_radio_bd()
+        End If
+        mp1.Ctlcontrols.stop()
+        playbar.Visible = False
+        endapp.Start()
+    End Sub
+
+    Private Sub endapp_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles endapp.Tick
+        Opacity -= 0.1
+        If Opacity < 0.1 Then Close()
     End Sub
 
     Public Function desencriptar(ByVal lista As String) As Object

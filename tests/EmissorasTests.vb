@@ -1,5 +1,6 @@
 Imports kcatch.My
 
+<Collection("KCatch")>
 Public Class EmissorasTests
 
     Private Shared ReadOnly chave As String = "HKEY_CURRENT_USER\Software\KCatch"

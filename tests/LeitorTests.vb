@@ -1,7 +1,10 @@
+Imports System.IO
+Imports System.Reflection
 Imports System.Threading
 Imports kcatch.My
 Imports WMPLib
 
+<Collection("KCatch")>
 Public Class LeitorTests
 
     Private Shared Function Estado() As WMPPlayState
@@ -89,5 +92,28 @@ Public Class LeitorTests
         Ui.Programa()
         Assert.Equal("Selecione uma emissora na lista.", Ui.Message(Sub() Ui.Clicar(Ui.Form1.onl)))
         Assert.Equal("Não está a ouvir nenhuma emissora.", Ui.Message(Sub() Ui.Form1.ie.PerformClick()))
+        Assert.Equal("Selecione a emissora que quer adicionar aos favoritos.", Ui.Message(Sub() Ui.Form1.adicionarfavoritos.PerformClick()))
+        Assert.Equal("Para gravar, comece por ouvir uma emissora.", Ui.Message(Sub() Ui.Form1.saveemiss.PerformClick()))
+    End Sub
+
+    <Fact>
+    Public Sub GravacaoCopiaOStreamParaOFicheiroEscolhido()
+        Ui.Programa()
+        TocarPrimeira()
+        Dim ficheiro As String = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "gravacao.wav")
+        Ui.Modal(Sub() Ui.Form1.saveemiss.PerformClick(), "DialogForm",
+                 Function(f)
+                     Dim dialogo As FileDialog = Ui.Form1.guardarficheiro
+                     Dim campo As BindingFlags = BindingFlags.NonPublic Or BindingFlags.Instance
+                     CType(GetType(FileDialog).GetField("fileNameComboBox", campo).GetValue(dialogo), ComboBox).Text = ficheiro
+                     CType(GetType(FileDialog).GetField("openSaveButton", campo).GetValue(dialogo), Button).PerformClick()
+                     Return Nothing
+                 End Function)
+        Assert.True(Ui.Wait(Function() Ui.Form1.recsound.Visible AndAlso Ui.Form1.infor1.Text = "A gravar: 1 s"))
+        Ui.Run(Sub() Ui.Form1.saveemiss.PerformClick())
+        Dim dados As Byte() = File.ReadAllBytes(ficheiro)
+        Assert.Equal("RIFF", Text.Encoding.ASCII.GetString(dados, 0, 4))
+        Assert.True(dados.Length > 800)
+        Assert.True(Ui.Run(Function() Ui.Form1.saveemiss.Text = "Gravar emissão" AndAlso Not Ui.Form1.recsound.Visible AndAlso Ui.Form1.notif_n2.Visible))
     End Sub
 End Class

@@ -1,7 +1,16 @@
 Imports System.Reflection
 Imports System.Threading
 
-<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+''' <summary>All the tests share the program's forms, its registry and the server, so they run one at a time.</summary>
+<CollectionDefinition("KCatch")>
+Public Class Colecao
+    Implements ICollectionFixture(Of Colecao), IDisposable
+
+    ' The last main window is closed as the program closes it, not left to Mono's finalizers at exit.
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Ui.Run(Sub() kcatch.My.MyProject.Forms.Form1 = Nothing)
+    End Sub
+End Class
 
 ''' <summary>
 ''' Runs the program's forms on one thread with a message loop, as the program does, so that the
@@ -54,6 +63,7 @@ Public Class Ui
     Public Shared Sub Programa()
         Dim servidor As String = Endereco
         Registry.SetValue("HKEY_CURRENT_USER\Software\KCatch", "Pais", 193)
+        Registry.SetValue("HKEY_CURRENT_USER\Software\KCatch", "log_u_id", "")
         Run(Sub()
                 kcatch.My.MyProject.Forms.Form1 = Nothing
                 Form1.Show()
@@ -93,18 +103,21 @@ Public Class Ui
 
     ''' <summary>Starts an action that opens a message box, closes the box and returns its text.</summary>
     Public Shared Function Message(ByVal a As Action) As String
+        Return Modal(a, "MessageBoxForm", Function(f)
+                                              f.Close()
+                                              Return CStr(f.GetType.GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f))
+                                          End Function)
+    End Function
+
+    ''' <summary>Starts an action that opens a modal form of this type and answers the form as a user would.</summary>
+    Public Shared Function Modal(ByVal a As Action, ByVal tipo As String, ByVal resposta As Func(Of Form, String)) As String
         Dim texto As String = Nothing
         alvo.BeginInvoke(a)
         Assert.True(Wait(Function()
-                             For Each f As Form In Application.OpenForms
-                                 If f.GetType.Name = "MessageBoxForm" Then
-                                     texto = CStr(f.GetType.GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f))
-                                     f.Close()
-                                     Return True
-                                 End If
-                             Next
-                             Return False
-                         End Function), "no message box")
+                             Dim aberto As Form = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(f) f.GetType.Name = tipo)
+                             If aberto IsNot Nothing Then texto = resposta(aberto)
+                             Return aberto IsNot Nothing
+                         End Function), "no " & tipo)
         Return texto
     End Function
 End Class

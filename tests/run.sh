@@ -5,4 +5,4 @@ set -e
 cd "$(dirname "$0")/.."
 dotnet build tests/kcatch.Tests.vbproj -nologo -v q
 runner="${NUGET_PACKAGES:-$HOME/.nuget/packages}/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe"
-HOME=$(mktemp -d) MONO_IOMAP=all xvfb-run -a mono "$runner" tests/bin/Debug/net48/kcatch.Tests.dll "$@"
+HOME=$(mktemp -d) MONO_IOMAP=all xvfb-run -a mono "$runner" tests/bin/Debug/net48/kcatch.Tests.dll -noappdomain "$@"
