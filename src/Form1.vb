@@ -77,12 +77,8 @@ Partial Public Class Form1
         Directory.CreateDirectory(temphomedir)
         My.Computer.Registry.CurrentUser.CreateSubKey("Software\KCatch").Close()
         carregar_favoritos()
-        animinfo.Start()
-        controlinicial.Start()
-        startinfo.Start()
-        Timer1.Start()
-        For Each periodico As Timer In {proc_actualizar, verificar_conta, contrololig, tentarconectar1, controlanimsom1, Timercontrolprog, actualizar_img, actualizar_fav}
-            periodico.Start()
+        For Each relogio As Timer In {animinfo, controlinicial, startinfo, Timer1, proc_actualizar, verificar_conta, contrololig, tentarconectar1, controlanimsom1, Timercontrolprog, actualizar_img, actualizar_fav}
+            relogio.Start()
         Next
     End Sub
 
