@@ -156,10 +156,11 @@ Partial Public Class Form1
     End Sub
 
     Private Sub onl_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles onl.Click
-        If selecionada() Is Nothing Then
+        Dim nome As String = selecionada()
+        If nome Is Nothing Then
             MsgBox("Selecione uma emissora na lista.", MsgBoxStyle.Information)
         Else
-            tocar(selecionada())
+            tocar(nome)
         End If
     End Sub
 
