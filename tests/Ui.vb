@@ -6,9 +6,8 @@ Imports System.Threading
 Public Class Colecao
     Implements ICollectionFixture(Of Colecao), IDisposable
 
-    ' The last main window is closed as the program closes it, not left to Mono's finalizers at exit.
     Public Sub Dispose() Implements IDisposable.Dispose
-        Ui.Run(Sub() kcatch.My.MyProject.Forms.Form1 = Nothing)
+        Ui.Run(AddressOf Ui.Fechar)
     End Sub
 End Class
 
@@ -65,10 +64,19 @@ Public Class Ui
         Registry.SetValue("HKEY_CURRENT_USER\Software\KCatch", "Pais", 193)
         Registry.SetValue("HKEY_CURRENT_USER\Software\KCatch", "log_u_id", "")
         Run(Sub()
-                kcatch.My.MyProject.Forms.Form1 = Nothing
+                Fechar()
                 Form1.Show()
             End Sub)
         Assert.True(Wait(Function() Form1.radios.Items.Count > 0), "no stations")
+    End Sub
+
+    ''' <summary>
+    ''' Disposes the main window. Mono's NotifyIcon does not join the form's components, so its tray
+    ''' icon is disposed here too rather than left to Mono's finalizers, which fail at exit.
+    ''' </summary>
+    Friend Shared Sub Fechar()
+        Form1.playbar.Dispose()
+        kcatch.My.MyProject.Forms.Form1 = Nothing
     End Sub
 
     ''' <summary>The program's main window (its default instance, as the forms use it).</summary>
