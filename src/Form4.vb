@@ -90,7 +90,7 @@ Public Class Form4
         Me.Close()
     End Sub
 
-    Private Sub brasilband_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles brasilband.Click
+    Private Sub brasilband_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles brasilband.Click, brasil.Click
         'comando para registar no registo o país
         Dim defineRegistry As RegistryKey = Microsoft.Win32.Registry.CurrentUser.OpenSubKey("Software\KCatch", True)
         ' This is the value the load step maps to BR, so the dialog shows this choice next time.

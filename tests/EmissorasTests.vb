@@ -19,7 +19,7 @@ Public Class EmissorasTests
         Ui.Run(Sub()
                    MyProject.Forms.Form1.nradio = New List(Of radio) From {New radio With {.nome_radio = "Alfa"}, New radio With {.nome_radio = "Norte"}, New radio With {.nome_radio = "Sul"}}
                    MyProject.Forms.Form4.Show()
-                   MyProject.Forms.Form4.brasilband.PerformClick()
+                   MyProject.Forms.Form4.brasil.PerformClick()
                End Sub)
         Assert.Equal({"Onda Carioca", "Radio Paulista"}, Ui.Run(Function() MyProject.Forms.Form1.radios.Items.Cast(Of String).ToArray))
         Assert.Equal("2", Ui.Run(Function() MyProject.Forms.Form1.nemiss.Text))
