@@ -426,7 +426,7 @@ Partial Public Class Form1
     Private Sub registarefechar()
         Try
             If My.Computer.FileSystem.FileExists(localtemp & "favsave.db") Then My.Computer.FileSystem.DeleteFile(localtemp & "favsave.db")
-            My.Computer.Network.DownloadFile(localoffiles & "engine/favoritos.php?user=" & userid & "&pass=" & useridpass & "&fav=" & saveinfo, localtemp & "favsave.db")
+            My.Computer.Network.DownloadFile(localoffiles & "engine/favoritos.php?user=" & Uri.EscapeDataString(userid) & "&pass=" & Uri.EscapeDataString(useridpass) & "&fav=" & Uri.EscapeDataString(saveinfo), localtemp & "favsave.db")
         Catch ex As Exception
 
         End Try
@@ -436,7 +436,7 @@ Partial Public Class Form1
     Private Sub obter_favoritos()
         Try
             If My.Computer.FileSystem.FileExists(localtemp & "favsavetemp.db") Then My.Computer.FileSystem.DeleteFile(localtemp & "favsavetemp.db")
-            My.Computer.Network.DownloadFile(localoffiles & "engine/obterfavoritos.php?user=" & userid & "&pass=" & useridpass, localtemp & "favsavetemp.db")
+            My.Computer.Network.DownloadFile(localoffiles & "engine/obterfavoritos.php?user=" & Uri.EscapeDataString(userid) & "&pass=" & Uri.EscapeDataString(useridpass), localtemp & "favsavetemp.db")
             Dim savebr As String
             savebr = My.Computer.FileSystem.ReadAllText(localtemp & "favsavetemp.db")
             If Not My.Computer.FileSystem.FileExists(temphomedir & "\favoritos.db") Then File.Create(temphomedir & "\favoritos.db").Close()
@@ -465,7 +465,7 @@ Partial Public Class Form1
 
         ler = ""
         Try
-            My.Computer.Network.DownloadFile(validatelogin & "uiuser=" + userid & "&uipass=" & useridpass, localtemp & "kcatch_tmp_files\loginstate.db")
+            My.Computer.Network.DownloadFile(validatelogin & "uiuser=" + Uri.EscapeDataString(userid) & "&uipass=" & Uri.EscapeDataString(useridpass), localtemp & "kcatch_tmp_files\loginstate.db")
             Dim file2 As StreamReader
             file2 = File.OpenText(localtemp & "kcatch_tmp_files\loginstate.db")
             While Not file2.EndOfStream
@@ -492,7 +492,7 @@ Partial Public Class Form1
     Private Sub apagar_ultima_radio_bd()
         Try
             If My.Computer.FileSystem.FileExists(localtemp & "deleterbd.db") Then My.Computer.FileSystem.DeleteFile(localtemp & "deleterbd.db")
-            My.Computer.Network.DownloadFile(localoffiles & "engine/clearaouvir.php?user=" & userid & "&pass=" & useridpass, localtemp & "deleterbd.db")
+            My.Computer.Network.DownloadFile(localoffiles & "engine/clearaouvir.php?user=" & Uri.EscapeDataString(userid) & "&pass=" & Uri.EscapeDataString(useridpass), localtemp & "deleterbd.db")
         Catch ex As Exception
 
         End Try
