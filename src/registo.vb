@@ -65,10 +65,10 @@ Public Class registo
     End Sub
 
     Private Sub nregisto_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles nregisto.Click
-        infor.Text = "A efetuar o registo... Aguarde."
         If fpass.Text = fpass2.Text Then
             If femail.Text.Contains("@") Then
                 If fuser.Text.Length > 3 Then
+                    infor.Text = "A efetuar o registo... Aguarde."
                     md5pass = md5convert(fpass.Text)
                     tempdirectory = Path.GetTempPath()
                     If Directory.Exists(tempdirectory & "\kcatch_tempfiles") Then
@@ -77,6 +77,14 @@ Public Class registo
                         Directory.CreateDirectory(tempdirectory & "\kcatch_tempfiles")
                     End If
                     efetuarregisto = New Thread(AddressOf efetuarregistoonline)
+                    fuser.Enabled = False
+                    femail.Enabled = False
+                    fpass.Enabled = False
+                    fpass2.Enabled = False
+                    nregisto.Enabled = False
+                    cancelar.Enabled = False
+                    iniciarreg()
+                    controlreg.Enabled = True
                     efetuarregisto.Start()
                 Else
                     MsgBox("O nome de utilizador introduzido é muito pequeno. Introduza um nome de utilizador com 4 ou mais caracteres.", MsgBoxStyle.Information)

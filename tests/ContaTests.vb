@@ -3,9 +3,9 @@ Imports kcatch.My
 <Collection("KCatch")>
 Public Class ContaTests
 
-    Private Shared Function Registar(ByVal utilizador As String, ByVal email As String, ByVal pass As String, ByVal pass2 As String) As String
+    Private Shared Function Registar(ByVal utilizador As String, ByVal email As String, ByVal pass As String, ByVal pass2 As String, Optional ByVal formNovo As Boolean = True) As String
         Return Ui.Message(Sub()
-                              MyProject.Forms.registo = Nothing
+                              If formNovo Then MyProject.Forms.registo = Nothing
                               MyProject.Forms.registo.Show()
                               MyProject.Forms.registo.fuser.Text = utilizador
                               MyProject.Forms.registo.femail.Text = email
@@ -42,6 +42,9 @@ Public Class ContaTests
         Assert.StartsWith("Registo efetuado com sucesso", Registar("maria", "maria@exemplo.pt", "segredo", "segredo"))
         Assert.Equal("Sessão iniciada como maria.", Ui.Message(Sub() Return))
         Assert.Equal(1, Ui.Run(Function() Ui.Form1.estadoconta))
+        Ui.Run(Sub() Ui.Form1.DesconectarToolStripMenuItem.PerformClick())
+        Assert.StartsWith("Registo efetuado com sucesso", Registar("marta", "marta@exemplo.pt", "segredo", "segredo", False))
+        Assert.Equal("Sessão iniciada como marta.", Ui.Message(Sub() Return))
     End Sub
 
     <Fact>
@@ -64,9 +67,9 @@ Public Class ContaTests
     <Fact>
     Public Sub EntrarTrocaOsMenusETrazOsFavoritosDoServidor()
         Ui.Programa()
-        NoServidor("engine/control/registo.php?uiuser=rui&uiemail=rui@exemplo.pt&uipass=" & Md5("segredo"))
-        NoServidor("engine/favoritos.php?user=rui&pass=" & Md5("segredo") & "&fav=Rádio Cerrado,Onda Norte")
-        Assert.Equal("Sessão iniciada como rui.", Entrar("rui", "segredo"))
+        NoServidor("engine/control/registo.php?uiuser=rui%26ana&uiemail=rui@exemplo.pt&uipass=" & Md5("segredo"))
+        NoServidor("engine/favoritos.php?user=rui%26ana&pass=" & Md5("segredo") & "&fav=Rádio Cerrado,Onda Norte")
+        Assert.Equal("Sessão iniciada como rui&ana.", Entrar("rui&ana", "segredo"))
         Assert.Equal({False, True}, Menus())
         Assert.True(Ui.Wait(Function() Ui.Form1.favoritos.Items.Contains("Rádio Cerrado") AndAlso Ui.Form1.favoritos.Items.Contains("Onda Norte")))
     End Sub
@@ -96,15 +99,15 @@ Public Class ContaTests
     <Fact>
     Public Sub SairComSessaoGuardaOsFavoritosNoServidorEFecha()
         Ui.Programa()
-        NoServidor("engine/control/registo.php?uiuser=ines&uiemail=ines@exemplo.pt&uipass=" & Md5("segredo"))
-        Entrar("ines", "segredo")
+        NoServidor("engine/control/registo.php?uiuser=ines%26rui&uiemail=ines@exemplo.pt&uipass=" & Md5("segredo"))
+        Entrar("ines&rui", "segredo")
         Dim janela As kcatch.Form1 = Ui.Run(Function() Ui.Form1)
         Ui.Run(Sub()
                    Ui.Form1.radios.SelectedItem = "Rádio Atlântico"
                    Ui.Form1.adicionarfavoritos.PerformClick()
                    Ui.Form1.sair.PerformClick()
                End Sub)
-        Assert.Contains("Rádio Atlântico", NoServidor("engine/obterfavoritos.php?user=ines&pass=" & Md5("segredo")).Split(","c))
+        Assert.Contains("Rádio Atlântico", NoServidor("engine/obterfavoritos.php?user=ines%26rui&pass=" & Md5("segredo")).Split(","c))
         Assert.True(Ui.Wait(Function() janela.IsDisposed))
     End Sub
 End Class
