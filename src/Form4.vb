@@ -5,7 +5,7 @@ Public Class Form4
     Private ler2 As String
     Private paisn As String
     Private somou As Integer
-    Private _pais_ As Integer
+    Private codigopais As Integer
     ''' <summary>
     ''' Only the button for the other list stays enabled, so the current list can't be picked again.
     ''' </summary>
@@ -14,10 +14,10 @@ Public Class Form4
         '================================================================================
         '                             Ler do registo o país
         '================================================================================
-        _pais_ = Convert.ToInt32(My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\KCatch", "Pais", Nothing))
+        codigopais = Convert.ToInt32(My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\KCatch", "Pais", Nothing))
         ' 193 selects PT and 32 selects BR; any other value, including a missing one read as 0,
         ' falls back to PT.
-        Select Case _pais_
+        Select Case codigopais
             Case 193
                 paisn = "PT"
             Case 32
@@ -64,11 +64,11 @@ Public Class Form4
         Dim Letra() As Char = ler.ToArray
         ' The value is read as comma-separated fields; each comma closes one field, so text after
         ' the last comma is never added.
-        For x As Double = 0 To ler.Length - 1
+        For x As Integer = 0 To ler.Length - 1
             'verificar as virgulas para começar uma nova coluna
-            If Convert.ToString(Letra(Math.Round(x))) <> "," Then
+            If Letra(x) <> ","c Then
                 'acrescentar palavra caracter por caracter
-                ler2 &= Convert.ToString(Letra(Math.Round(x)))
+                ler2 &= Letra(x)
             Else
                 'carregar a(s) rádios
                 somou += 1
@@ -107,11 +107,11 @@ Public Class Form4
         'verificar palavra a palavra...
         Dim Letra() As Char = ler.ToArray
         ' Same parsing as the Portuguese list, but reading EmissorasBR.
-        For x As Double = 0 To ler.Length - 1
+        For x As Integer = 0 To ler.Length - 1
             'verificar as virgulas para começar uma nova coluna
-            If Convert.ToString(Letra(Math.Round(x))) <> "," Then
+            If Letra(x) <> ","c Then
                 'acrescentar palavra caracter por caracter
-                ler2 &= Convert.ToString(Letra(Math.Round(x)))
+                ler2 &= Letra(x)
             Else
                 'carregar a(s) rádios
                 somou += 1
@@ -141,14 +141,12 @@ Public Class Form4
         Form1.pais.BackgroundImage = Form1.pt1.BackgroundImage
         '---------------------------------------------------------------------
         Form1.radios.Items.Clear()
-        Dim contal As Integer = 0
-        contal = Form1.nradio.Count
         ' The Portuguese list is rebuilt from Form1.nradio in memory, not re-read from the
         ' registry, and its count comes from nradio.Count.
         For Each ne As radio In Form1.nradio
             Form1.radios.Items.Add(ne.nome_radio)
         Next
-        Form1.nemiss.Text = Convert.ToString(contal)
+        Form1.nemiss.Text = Convert.ToString(Form1.nradio.Count)
         Me.Close()
     End Sub
 End Class
