@@ -397,7 +397,7 @@ Partial Public Class Form1
         If Opacity < 0.1 Then Close()
     End Sub
 
-    Public Function desencriptar(ByVal lista As String) As Object
+    Public Function desencriptar(ByVal lista As String) As String
         lista = lista.Replace("@", "d")
         lista = lista.Replace("£", "a")
         lista = lista.Replace("§", "r")
@@ -440,10 +440,8 @@ Partial Public Class Form1
             Dim savebr As String
             savebr = My.Computer.FileSystem.ReadAllText(localtemp & "favsavetemp.db")
             If Not My.Computer.FileSystem.FileExists(temphomedir & "\favoritos.db") Then File.Create(temphomedir & "\favoritos.db").Close()
-            Dim savebr2 As String
-            savebr2 = My.Computer.FileSystem.ReadAllText(Convert.ToString(temphomedir & "\favoritos.db"))
             Dim writebr As StreamWriter
-            writebr = New StreamWriter(Convert.ToString(temphomedir & "\favoritos.db"), False)
+            writebr = New StreamWriter(temphomedir & "\favoritos.db", False)
             writebr.Write(savebr)
             writebr.Close()
             My.Computer.Registry.SetValue("HKEY_CURRENT_USER\Software\KCatch\", "upfav", 1)
@@ -465,7 +463,7 @@ Partial Public Class Form1
 
         ler = ""
         Try
-            My.Computer.Network.DownloadFile(validatelogin & "uiuser=" + Uri.EscapeDataString(userid) & "&uipass=" & Uri.EscapeDataString(useridpass), localtemp & "kcatch_tmp_files\loginstate.db")
+            My.Computer.Network.DownloadFile(validatelogin & "uiuser=" & Uri.EscapeDataString(userid) & "&uipass=" & Uri.EscapeDataString(useridpass), localtemp & "kcatch_tmp_files\loginstate.db")
             Dim file2 As StreamReader
             file2 = File.OpenText(localtemp & "kcatch_tmp_files\loginstate.db")
             While Not file2.EndOfStream

@@ -34,7 +34,6 @@ Public Class registo
 
     Private Sub efetuarregistoonline()
         'online
-        Dim waitervalor As Integer = 0
         If My.Computer.FileSystem.FileExists(tempdirectory & "\kcatch_tempfiles\op_re.db") Then
             My.Computer.FileSystem.DeleteFile(tempdirectory & "\kcatch_tempfiles\op_re.db")
         End If

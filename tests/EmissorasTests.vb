@@ -7,7 +7,7 @@ Public Class EmissorasTests
 
     <Fact>
     Public Sub DesencriptarDevolveAListaNomeStreamSite()
-        Dim lista As String = Ui.Run(Function() CStr(MyProject.Forms.Form1.desencriptar("R£@)´ N´§{#|»{{~://#}#`~l´/º|»{{~://#}#`~l´/|")))
+        Dim lista As String = Ui.Run(Function() MyProject.Forms.Form1.desencriptar("R£@)´ N´§{#|»{{~://#}#`~l´/º|»{{~://#}#`~l´/|"))
         Assert.Equal("Radio Norte,http://exemplo/1,http://exemplo/,", lista)
     End Sub
 
