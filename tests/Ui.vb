@@ -55,12 +55,11 @@ Public Class Ui
             End Try
         Next
         kcatch.My.MySettings.Default("servidor") = "http://127.0.0.1:" & porta & "/"
-        Return "http://127.0.0.1:" & porta & "/"
+        Return kcatch.My.MySettings.Default.servidor
     End Function
 
     ''' <summary>Opens a new main window as the program does at its start, talking to the stand-in server.</summary>
     Public Shared Sub Programa()
-        Dim servidor As String = Endereco
         Registry.SetValue("HKEY_CURRENT_USER\Software\KCatch", "Pais", 193)
         Registry.SetValue("HKEY_CURRENT_USER\Software\KCatch", "log_u_id", "")
         Run(Sub()
