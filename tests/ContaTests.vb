@@ -52,7 +52,7 @@ Public Class ContaTests
         Ui.Programa()
         NoServidor("engine/control/registo.php?uiuser=joana&uiemail=joana@exemplo.pt&uipass=" & Md5("segredo"))
         Assert.StartsWith("Ocorreu um erro a efetuar o registo", Registar("joana", "outra@exemplo.pt", "outro", "outro"))
-        Assert.True(Ui.Run(Function() MyProject.Forms.registo.fuser.Enabled AndAlso MyProject.Forms.registo.nregisto.Enabled))
+        Assert.True(Ui.Wait(Function() MyProject.Forms.registo.fuser.Enabled AndAlso MyProject.Forms.registo.nregisto.Enabled))
     End Sub
 
     <Fact>
